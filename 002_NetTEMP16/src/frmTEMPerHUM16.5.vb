@@ -525,7 +525,7 @@ Partial Public Class frmTEMPerHUM16
         If (File.Exists(soundFile)) Then
 
             Dim sound As PlaySound = New PlaySound()
-            sound.playsound(soundFile)
+            sound.playWave(soundFile)
 
         End If
 
