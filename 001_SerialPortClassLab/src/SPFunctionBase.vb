@@ -366,36 +366,36 @@ Public Class SPFunctionBase
         byteData = SPControl.SDin()
         HiLowSCLK()
         Data = byteData(0)
-        Data2 = byteData(0)
+        Data2 = byteData(1)
 
         byteData = SPControl.SDin()
         HiLowSCLK()
         Data &= byteData(0)
-        Data2 &= byteData(0)
+        Data2 &= byteData(1)
         byteData = SPControl.SDin()
         HiLowSCLK()
         Data &= byteData(0)
-        Data2 &= byteData(0)
+        Data2 &= byteData(1)
         byteData = SPControl.SDin()
         HiLowSCLK()
         Data &= byteData(0)
-        Data2 &= byteData(0)
+        Data2 &= byteData(1)
         byteData = SPControl.SDin()
         HiLowSCLK()
         Data &= byteData(0)
-        Data2 &= byteData(0)
+        Data2 &= byteData(1)
         byteData = SPControl.SDin()
         HiLowSCLK()
         Data &= byteData(0)
-        Data2 &= byteData(0)
+        Data2 &= byteData(1)
         byteData = SPControl.SDin()
         HiLowSCLK()
         Data &= byteData(0)
-        Data2 &= byteData(0)
+        Data2 &= byteData(1)
         byteData = SPControl.SDin()
         HiLowSCLK()
         Data &= byteData(0)
-        Data2 &= byteData(0)
+        Data2 &= byteData(1)
 
         ReadPvalue = SPControl.SDin()
 
@@ -403,49 +403,49 @@ Public Class SPFunctionBase
 
         byteData = SPControl.SDin()
         Data &= byteData(0)
-        Data2 &= byteData(0)
+        Data2 &= byteData(1)
 
         HiLowSCLK()
 
         byteData = SPControl.SDin()
         Data &= byteData(0)
-        Data2 &= byteData(0)
+        Data2 &= byteData(1)
 
         HiLowSCLK()
 
         byteData = SPControl.SDin()
         Data &= byteData(0)
-        Data2 &= byteData(0)
+        Data2 &= byteData(1)
 
         HiLowSCLK()
 
         byteData = SPControl.SDin()
         Data &= byteData(0)
-        Data2 &= byteData(0)
+        Data2 &= byteData(1)
 
         HiLowSCLK()
 
         byteData = SPControl.SDin()
         Data &= byteData(0)
-        Data2 &= byteData(0)
+        Data2 &= byteData(1)
 
         HiLowSCLK()
 
         byteData = SPControl.SDin()
         Data &= byteData(0)
-        Data2 &= byteData(0)
+        Data2 &= byteData(1)
 
         HiLowSCLK()
 
         byteData = SPControl.SDin()
         Data &= byteData(0)
-        Data2 &= byteData(0)
+        Data2 &= byteData(1)
 
         HiLowSCLK()
 
         byteData = SPControl.SDin()
         Data &= byteData(0)
-        Data2 &= byteData(0)
+        Data2 &= byteData(1)
 
         SPControl.Sclk(False)
         SPControl.Delay(1)
