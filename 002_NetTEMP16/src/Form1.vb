@@ -79,24 +79,32 @@ Partial Public Class frmTEMPerHUM16
         LanguageSwitch.getNames(Me, CStr(cboLanguage.SelectedValue))
         htShowText = LanguageSwitch.ReadShowTextResource(Me.Name, CStr(cboLanguage.SelectedValue))
         ' Columns are cleared before being re-added; without this each language change would
-        ' append six more headers. Subitems line up by position, so keep this column order the
-        ' same in both lists.
+        ' append ten more headers. Subitems line up by position, so keep this column order the
+        ' same in both lists and as the load builds them.
         lvwA.Columns.Clear()
-        ' Widths total 60+101+79+76+73+112 = 501 pixels. A key missing from the ShowText section
-        ' gives a Nothing header text.
+        ' Widths total 60+101+79+76+73+90+60+60+60+112 = 771 pixels. A key missing from the
+        ' ShowText section gives a Nothing header text.
         lvwA.Columns.Add(indexHtValue(htShowText, "NO"), 60, HorizontalAlignment.Center)
         lvwA.Columns.Add(indexHtValue(htShowText, "Temperature"), 101, HorizontalAlignment.Center)
         lvwA.Columns.Add(indexHtValue(htShowText, "Max"), 79, HorizontalAlignment.Center)
         lvwA.Columns.Add(indexHtValue(htShowText, "Min"), 76, HorizontalAlignment.Center)
         lvwA.Columns.Add(indexHtValue(htShowText, "Avg"), 73, HorizontalAlignment.Center)
+        lvwA.Columns.Add(indexHtValue(htShowText, "HUMhum"), 90, HorizontalAlignment.Center)
+        lvwA.Columns.Add(indexHtValue(htShowText, "HUMmax"), 60, HorizontalAlignment.Center)
+        lvwA.Columns.Add(indexHtValue(htShowText, "HUMmin"), 60, HorizontalAlignment.Center)
+        lvwA.Columns.Add(indexHtValue(htShowText, "HUMavg"), 60, HorizontalAlignment.Center)
         lvwA.Columns.Add(indexHtValue(htShowText, "Nickname"), 112, HorizontalAlignment.Center)
-        ' Same six columns and widths as lvwA, so the two channel groups stay aligned.
+        ' Same ten columns and widths as lvwA, so the two channel groups stay aligned.
         lvwB.Columns.Clear()
         lvwB.Columns.Add(indexHtValue(htShowText, "NO"), 60, HorizontalAlignment.Center)
         lvwB.Columns.Add(indexHtValue(htShowText, "Temperature"), 101, HorizontalAlignment.Center)
         lvwB.Columns.Add(indexHtValue(htShowText, "Max"), 79, HorizontalAlignment.Center)
         lvwB.Columns.Add(indexHtValue(htShowText, "Min"), 76, HorizontalAlignment.Center)
         lvwB.Columns.Add(indexHtValue(htShowText, "Avg"), 73, HorizontalAlignment.Center)
+        lvwB.Columns.Add(indexHtValue(htShowText, "HUMhum"), 90, HorizontalAlignment.Center)
+        lvwB.Columns.Add(indexHtValue(htShowText, "HUMmax"), 60, HorizontalAlignment.Center)
+        lvwB.Columns.Add(indexHtValue(htShowText, "HUMmin"), 60, HorizontalAlignment.Center)
+        lvwB.Columns.Add(indexHtValue(htShowText, "HUMavg"), 60, HorizontalAlignment.Center)
         lvwB.Columns.Add(indexHtValue(htShowText, "Nickname"), 112, HorizontalAlignment.Center)
 
     End Sub

@@ -22,6 +22,8 @@ Partial Public Class frmTEMPerHUM16
         cboLanguage.DataSource = LanguageSwitch.GetLanguageList()
         cboLanguage.DisplayMember = "languageName"
         cboLanguage.ValueMember = "languageValue"
+        ' The box shows the stored language, so that choosing another one switches to it.
+        cboLanguage.SelectedValue = localLanguage
 
 
         lvwA.Columns.Clear()
