@@ -322,7 +322,8 @@ Partial Public Class frmTEMPerHUM16
         ' not zero-padded, so hour 9 gives "9h", not "09h".
         Dim fileName As String = pathName & "\NetTEMP 16_" & cboCOMPort.Text & "_" & Date.Now.Year & "Y" & Date.Now.Month & "M" & Date.Now.Day & "D" & Date.Now.Hour & "h"
         fileName = fileName & ".csv"
-
+        ' A new hourly file numbers its rows from 1.
+        If File.Exists(fileName) = False Then ListNo = 1
 
         ' The columns must stay in the order of the header below. Each sensor gives its
         ' temperature (SubItems 1) and then its humidity (SubItems 5), for A01..A08 and then
@@ -365,10 +366,9 @@ Partial Public Class frmTEMPerHUM16
         ' The folder is created before the first write so that appending to a file in a missing
         ' folder does not fail.
         If My.Computer.FileSystem.DirectoryExists(pathName) = False Then My.Computer.FileSystem.CreateDirectory(pathName)    '文件夹
-        ' The header is written only when the hourly file does not exist yet, and ListNo restarts
-        ' there. Later rows are appended to the same file.
+        ' The header is written only when the hourly file does not exist yet. Later rows are
+        ' appended to the same file.
         If File.Exists(fileName) = False Then
-            ListNo = 1
             My.Computer.FileSystem.WriteAllText(fileName, "NO ,Time ,A01TEMP,A01HUM,A02TEMP,A02HUM,A03TEMP,A03HUM,A04TEMP,A04HUM,A05TEMP,A05HUM,A06TEMP,A06HUM,A07TEMP,A07HUM,A08TEMP,A08HUM,B01TEMP,B01HUM,B02TEMP,B02HUM,B03TEMP,B03HUM,B04TEMP,B04HUM,B05TEMP,B05HUM,B06TEMP,B06HUM,B07TEMP,B07HUM,B08TEMP,B08HUM" & vbNewLine, True)
         End If
         My.Computer.FileSystem.WriteAllText(fileName, saveList, True)
