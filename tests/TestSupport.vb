@@ -15,9 +15,7 @@ Friend Module TestSupport
         Dim output As String = AppDomain.CurrentDomain.BaseDirectory
         Directory.SetCurrentDirectory(output)
         For Each folder As String In {"languageConfig", "wav"}
-            If Directory.Exists(Path.Combine(output, folder)) Then
-                Microsoft.VisualBasic.FileIO.FileSystem.CopyDirectory(Path.Combine(output, folder), Path.Combine(Application.StartupPath, folder), True)
-            End If
+            Microsoft.VisualBasic.FileIO.FileSystem.CopyDirectory(Path.Combine(output, folder), Path.Combine(Application.StartupPath, folder), True)
         Next
     End Sub
 
