@@ -80,19 +80,23 @@ Public Class LanguageAndSettingsTests
     End Sub
 
     <Fact>
-    Public Sub UnitChoiceIsSavedAndItAndReadOrStopAreRestored()
+    Public Sub UnitAndReadOrStopChoicesAreSavedAndRestored()
         WriteHub("COM5")
         Using main As frmMain = OpenMainWindow()
             Try
-                MonitoringWindow(main).rabUnitF.Checked = True
+                Dim window As frmTEMPerHUM16 = MonitoringWindow(main)
+                window.rabUnitF.Checked = True
                 Assert.False(New NetTEMP16.My.MySettings().UnitCOrF)
-                NetTEMP16.My.Settings.rabReadOrStop = False
+                window.rabRead.Checked = True
+                Assert.True(New NetTEMP16.My.MySettings().rabReadOrStop)
+                window.rabStopRead.Checked = True
+                Assert.False(New NetTEMP16.My.MySettings().rabReadOrStop)
                 main.NewItemToolStripMenuItem.PerformClick()
                 Dim reopened As frmTEMPerHUM16 = CType(main.MdiChildren(1), frmTEMPerHUM16)
                 Assert.True(reopened.rabUnitF.Checked)
                 Assert.True(reopened.rabStopRead.Checked)
+                Assert.False(reopened.TimerReadTemperatrue.Enabled)
             Finally
-                NetTEMP16.My.Settings.rabReadOrStop = True
                 NetTEMP16.My.Settings.UnitCOrF = True
                 NetTEMP16.My.Settings.Save()
             End Try

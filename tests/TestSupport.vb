@@ -59,7 +59,8 @@ Friend Module TestSupport
 
     ''' <summary>
     ''' Opens the main window as the program does; its Load opens the monitoring window. Its timed
-    ''' polling is stopped (a message box's loop would run it) so that tests poll by themselves.
+    ''' polling is stopped (a message box's loop would run it) so that tests poll by themselves; the
+    ''' window saves Stop, so the windows that follow start in it.
     ''' </summary>
     Function OpenMainWindow() As frmMain
         PrepareProgramFolder()

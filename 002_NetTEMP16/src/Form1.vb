@@ -109,6 +109,16 @@ Partial Public Class frmTEMPerHUM16
 
     End Sub
 
+    Private Sub lvw_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvwA.VisibleChanged, lvwB.VisibleChanged
+        ' For Mono: a list whose columns were re-added while its tab was hidden draws no header
+        ' until it is laid out again, which setting its view does once it is shown.
+        Dim lvw As ListView = CType(sender, ListView)
+        If lvw.Visible Then
+            lvw.View = View.List
+            lvw.View = View.Details
+        End If
+    End Sub
+
     Private Sub frmTEMPerHUM16_KeyDown(
                 ByVal sender As Object,
                 ByVal e As System.Windows.Forms.KeyEventArgs) _

@@ -251,10 +251,13 @@ Partial Public Class frmTEMPerHUM16
 
     End Sub
 
-    Private Sub rabRead_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rabRead.CheckedChanged
+    Private Sub rabRead_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rabRead.CheckedChanged, rabStopRead.CheckedChanged
 
-        ' Readings are taken only while rabRead is checked. Unchecking it stops the read timer.
+        ' Readings are taken only while rabRead is checked. Unchecking it stops the read timer, and
+        ' so does a load that checks rabStopRead while neither button is checked yet.
         TimerReadTemperatrue.Enabled = rabRead.Checked
+        My.Settings.rabReadOrStop = rabRead.Checked
+        My.Settings.Save()
 
     End Sub
 
@@ -394,6 +397,8 @@ Partial Public Class frmTEMPerHUM16
 
         txtSaveDirectory.Text = defaultFile
         saveFileDirectroy = defaultFile
+        My.Settings.RecordDirectroy = defaultFile
+        My.Settings.Save()
 
     End Sub
 
