@@ -57,6 +57,8 @@ Partial Public Class frmTEMPerHUM16
             rabRead.Checked = True
         Else
             rabStopRead.Checked = True
+            ' rabRead was not checked either, so its CheckedChanged does not stop the read timer.
+            TimerReadTemperatrue.Enabled = False
         End If
 
 

@@ -251,10 +251,9 @@ Partial Public Class frmTEMPerHUM16
 
     End Sub
 
-    Private Sub rabRead_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rabRead.CheckedChanged, rabStopRead.CheckedChanged
+    Private Sub rabRead_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rabRead.CheckedChanged
 
-        ' Readings are taken only while rabRead is checked. Unchecking it stops the read timer, and
-        ' so does a load that checks rabStopRead while neither button is checked yet.
+        ' Readings are taken only while rabRead is checked. Unchecking it stops the read timer.
         TimerReadTemperatrue.Enabled = rabRead.Checked
         My.Settings.rabReadOrStop = rabRead.Checked
         My.Settings.Save()
