@@ -69,6 +69,11 @@ Public Class AlarmMailRecordTests
                 tick.Invoke(window, {Nothing, EventArgs.Empty})
                 Assert.Equal("A01:25.00  ", server.Bodies(3)(2))
                 Assert.Equal("send count:2", window.labSendEmailCount.Text)
+                ' With every sensor inside its limits no mail goes out.
+                CType(GetField(window, "AUperLimit"), Double())(0) = 50
+                SetField(window, "sendMailCount", CInt(window.numSendMailInterval.Value * 60))
+                tick.Invoke(window, {Nothing, EventArgs.Empty})
+                Assert.Equal("send count:2", window.labSendEmailCount.Text)
             End Using
             Assert.Equal("Sending the mail failed", AnswerMessageBox(Sub() window.btnEmailTest.PerformClick()))
             window.chbAlarmSendEmail.Checked = False

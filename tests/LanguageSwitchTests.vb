@@ -8,6 +8,9 @@ Public Class LanguageSwitchTests
 
     <Fact>
     Public Sub ReadsLanguageListDefaultLanguageAndShowText()
+        ' Started from another folder, as from a shortcut, the files are still the program's own.
+        Directory.SetCurrentDirectory(Path.GetTempPath())
+        LanguageSwitch.WriteDefaultLanguage("English")
         Dim list As DataTable = LanguageSwitch.GetLanguageList()
         Assert.Equal("English", list.Rows(0)("languageName"))
         Assert.Equal("English", list.Rows(0)("languageValue"))

@@ -95,6 +95,7 @@ Friend Module TestSupport
         For i As Integer = 1 To 100
             If condition() Then Return True
             Threading.Thread.Sleep(100)
+            Application.DoEvents()
         Next
         Return False
     End Function

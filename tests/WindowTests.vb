@@ -33,6 +33,7 @@ Public Class WindowTests
             Dim window As frmTEMPerHUM16 = MonitoringWindow(main)
             Assert.False(window.TimerReadTemperatrue.Enabled)
             CType(GetField(window, "AError"), Double())(0) = 1.5
+            CType(GetField(window, "BError"), Double())(0) = -0.5
             PollPositionOne(window)
             WriteHub("COM5", "A1 7000 2000 0x1900")
             PollPositionOne(window)
@@ -44,6 +45,13 @@ Public Class WindowTests
             Assert.Equal("--", window.lvwB.Items(0).SubItems(5).Text)
             Assert.Equal(Color.LightBlue, row.BackColor)
             Assert.Equal(Color.Red, row.SubItems(2).ForeColor)
+
+            ' A timer tick reads on a worker thread; the display is changed on the window's thread.
+            Dim threads As New List(Of Integer)
+            AddHandler window.labInfo.TextChanged, Sub() threads.Add(Threading.Thread.CurrentThread.ManagedThreadId)
+            GetType(frmTEMPerHUM16).GetMethod("TimerReadTemperatrue_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(window, {Nothing, EventArgs.Empty})
+            Assert.True(WaitFor(Function() Not frmTEMPerHUM16.isInThread))
+            Assert.Equal({Threading.Thread.CurrentThread.ManagedThreadId, Threading.Thread.CurrentThread.ManagedThreadId}, threads)
         End Using
     End Sub
 
@@ -52,7 +60,7 @@ Public Class WindowTests
         WriteHub("COM5", "A1 6500 1000 0x1900")
         Using main As frmMain = OpenMainWindow()
             Dim window As frmTEMPerHUM16 = MonitoringWindow(main)
-            For Each box As CheckBox In {window.chbA01, window.chbA01Hum, window.chbB01, window.chbB01Hum}
+            For Each box As CheckBox In {window.chbA01, window.chbA01Hum, window.chbB01, window.chbB01Hum, window.chbA08}
                 box.Checked = True
             Next
             PollPositionOne(window)
@@ -62,6 +70,12 @@ Public Class WindowTests
             Assert.Empty(window.AxTChartB.Series(0).Points)
             Assert.False(window.chbB01.Checked)
             Assert.False(window.chbB01Hum.Checked)
+            ' turnNO 8 ends the sweep: its point shares the sweep's x, and the next sweep moves on by one.
+            SetField(window, "turnNO", CByte(8))
+            window.GUIControl()
+            Assert.Equal(0.0F, window.AxTChartA.Series(7).Points(0).X)
+            PollPositionOne(window)
+            Assert.Equal(1.0F, window.AxTChartA.Series(0).Points(1).X)
             window.btnAclear.PerformClick()
             Assert.Empty(window.AxTChartA.Series(0).Points)
         End Using

@@ -179,15 +179,13 @@ Public Class LanguageSwitch
     ''' <returns></returns>
     ''' <remarks></remarks>
     Shared Function ReadDefaultLanguage() As String
-        ' This relative path is resolved against the current working directory, not
-        ' Application.StartupPath as in the other readers.
-        Dim reader As New Xml.XmlTextReader("languageConfig/LanguageDefine.xml")
+        Dim reader As New Xml.XmlTextReader(Application.StartupPath & "\languageConfig\LanguageDefine.xml")
         Dim doc As New Xml.XmlDocument
         doc.Load(reader)
         Dim root As Xml.XmlNode = doc.DocumentElement
         Dim Language As Xml.XmlNode
         Language = root.SelectSingleNode("DefaultLanguage")
-        Dim result As String = Language.ToString
+        Dim result As String = ""
         If Language.InnerText = "" Then
         Else
             result = Language.InnerText
@@ -204,14 +202,13 @@ Public Class LanguageSwitch
         Dim Ds As New DataSet
         ' ReadXml infers the table layout from the file, so the file must contain a Language
         ' element with a DefaultLanguage child.
-        Ds.ReadXml("languageConfig/LanguageDefine.xml")
+        Ds.ReadXml(Application.StartupPath & "\languageConfig\LanguageDefine.xml")
         Dim Dt As DataTable = Ds.Tables("Language")
         ' Only the first Language row is changed.
         Dt.Rows(0).Item("DefaultLanguage") = lang
         Ds.AcceptChanges()
-        ' WriteXml rewrites the whole file from the DataSet, again relative to the working
-        ' directory.
-        Ds.WriteXml("languageConfig/LanguageDefine.xml")
+        ' WriteXml rewrites the whole file from the DataSet.
+        Ds.WriteXml(Application.StartupPath & "\languageConfig\LanguageDefine.xml")
     End Sub
     ''' <summary>
     ''' 根据窗体名称读取资源文件

@@ -21,6 +21,9 @@ Public Class SendEmail
             smtp.Send(email)
         Catch ex As Exception
             Return False
+        Finally
+            email.Dispose()
+            smtp.Dispose()
         End Try
         Return True
 

@@ -36,12 +36,16 @@ Partial Public Class frmTEMPerHUM16
         ' Hiding first keeps the window from looking frozen while this handler blocks the UI
         ' thread below.
         Me.Visible = False
+        ' No new read starts while the window closes.
+        TimerReadTemperatrue.Enabled = False
         Dim i As Integer = 0
         ' Polls every 10 ms for at most 1001 rounds, about 10 seconds, then lets the close go
-        ' ahead even if reading is still flagged as running.
+        ' ahead even if reading is still flagged as running. While it is, DoEvents runs what the
+        ' read hands to this thread, so that the read can end.
         While i <= 1000
             Thread.Sleep(10)
             If Not isInThread Then Exit While
+            Application.DoEvents()
             i = i + 1
         End While
 

@@ -254,15 +254,17 @@ Partial Public Class frmTEMPerHUM16
     ''' result of the call before.
     ''' </summary>
     Public Sub read()
-        ' read runs on a worker thread yet sets labInfo and calls GUIControl directly. This turns
-        ' off the check that would otherwise throw InvalidOperationException on those calls.
+        ' read runs on a worker thread, so it hands labInfo and GUIControl to the UI thread with
+        ' Invoke and waits for them there.
         Control.CheckForIllegalCrossThreadCalls = False
         ' The first call has no reading to show, so it only sets isFirsGUI. From the second call
         ' on, GUIControl runs before this call replaces Gloab_readTempAndHUMInfo, so it shows the
         ' previous poll.
         If isFirsGUI Then
-            labInfo.Text = CStr(turnNO)
-            GUIControl()
+            Me.Invoke(New MethodInvoker(Sub()
+                                            labInfo.Text = CStr(turnNO)
+                                            GUIControl()
+                                        End Sub))
         Else
             isFirsGUI = True
         End If
@@ -274,7 +276,7 @@ Partial Public Class frmTEMPerHUM16
         End If
         ' Shows the turn before and after the step, for example "3 cureent=4". On the first call
         ' the label is not set beforehand, so this appends to whatever text it already held.
-        labInfo.Text = labInfo.Text & " cureent=" & turnNO
+        Me.Invoke(New MethodInvoker(Sub() labInfo.Text = labInfo.Text & " cureent=" & turnNO))
         ' The sensor polled lags one step behind turnNO: turnNO 1 reads sensor 8, turnNO 2 reads
         ' sensor 1, and turnNO 8 reads sensor 7. Each of sensors 1 to 8 is polled once every eight
         ' calls.
@@ -295,13 +297,14 @@ Partial Public Class frmTEMPerHUM16
 
 
     ''' <summary>
-    ''' Each tick starts at most one read thread. A port error disables the timer, so no later tick
-    ''' polls again.
+    ''' Each tick starts at most one read thread. A port error disables the timer, so neither this
+    ''' tick nor a later one polls again.
     ''' </summary>
     Private Sub TimerReadTemperatrue_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerReadTemperatrue.Tick
         If SPFunctionBase.getCOMerror() Then
             TimerReadTemperatrue.Enabled = False
             MsgBox("COMPort is error!")
+            Exit Sub
         End If
 
         ' Only one read thread runs at a time. The flag is raised here on the UI thread before the

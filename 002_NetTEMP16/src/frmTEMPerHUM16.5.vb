@@ -22,20 +22,20 @@ Partial Public Class frmTEMPerHUM16
         '多线程操作不安全的处理
         System.Windows.Forms.Control.CheckForIllegalCrossThreadCalls = False
 
-        'NetTEMP A 通道处理
-        Gloab_readTempAndHUMInfo(0) = (Gloab_readTempAndHUMInfo(0) + AError(turnNO - 1))
-        ' The per-sensor offsets are added to the temperatures only. Humidity in slots 2 and 3 is
-        ' shown as read.
-        Gloab_readTempAndHUMInfo(1) = (Gloab_readTempAndHUMInfo(1) + BError(turnNO - 1))
-
-        ' A temperature of exactly 999 marks a failed read. The row then shows "--" instead of
-        ' figures, and its alarm and chart point are skipped.
+        ' A temperature of exactly 999, as read before any offset, marks a failed read. The row then
+        ' shows "--" instead of figures, and its alarm and chart point are skipped.
         If Gloab_readTempAndHUMInfo(0) = 999 Then
             AreadTemperatureHumidityOK = False
         End If
         If Gloab_readTempAndHUMInfo(1) = 999 Then
             BreadTemperatureHumidityOK = False
         End If
+
+        'NetTEMP A 通道处理
+        Gloab_readTempAndHUMInfo(0) = (Gloab_readTempAndHUMInfo(0) + AError(turnNO - 1))
+        ' The per-sensor offsets are added to the temperatures only. Humidity in slots 2 and 3 is
+        ' shown as read.
+        Gloab_readTempAndHUMInfo(1) = (Gloab_readTempAndHUMInfo(1) + BError(turnNO - 1))
 
         If AreadTemperatureHumidityOK Then
             ' The first good reading for a sensor seeds max, min and average. Otherwise the first
@@ -318,10 +318,6 @@ Partial Public Class frmTEMPerHUM16
         Catch
 
         End Try
-        If turnNO = 8 Then
-            'Add 1 to the XpontA for the trend
-            ChartxA = ChartxA + 1
-        End If
 
         ' Sensor n plots temperature on series n - 1 and humidity on series n + 7 of its channel's
         ' chart. Both charts use ChartxA as the x value, so points from one sweep line up.

@@ -305,7 +305,9 @@ Partial Public Class frmTEMPerHUM16
                     If ARealTemp(i) <> "--" AndAlso (Val(ARealTemp(i)) > AUperLimit(i) Or Val(ARealTemp(i)) < ALowerLimit(i)) Then Alarm = Alarm & "A0" & (i + 1) & ":" & ARealTemp(i) & "  "
                     If BRealTemp(i) <> "--" AndAlso (Val(BRealTemp(i)) > BUperLimit(i) Or Val(BRealTemp(i)) < BLowerLimit(i)) Then Alarm = Alarm & "B0" & (i + 1) & ":" & BRealTemp(i) & "  "
                 Next
-                If SendEmail.sendEmial(txtMailSMTP.Text, txtMailEmail.Text, txtMailUsername.Text, txtMailPassword.Text, "NetTEMP 16 " & txtMailPerfix.Text, Alarm, txtMailReciveMail.Text) Then
+                ' Nothing is sent while every sensor is inside its limits.
+                If Alarm = "" Then
+                ElseIf SendEmail.sendEmial(txtMailSMTP.Text, txtMailEmail.Text, txtMailUsername.Text, txtMailPassword.Text, "NetTEMP 16 " & txtMailPerfix.Text, Alarm, txtMailReciveMail.Text) Then
                     MailSueecss = MailSueecss + 1
                     labSendEmailCount.Text = indexHtValue(htShowText, "sendCount") & MailSueecss
                 Else
