@@ -8,7 +8,7 @@ Partial Public Class frmTEMPerHUM16
 #End Region 'Form1 申明
 #Region "Form1 主程序"
 
-    Private Sub Button5_Click(
+    Private Sub btnAErrorCSave_Click(
                 ByVal sender As System.Object,
                 ByVal e As System.EventArgs) _
         Handles btnAErrorCSave.Click

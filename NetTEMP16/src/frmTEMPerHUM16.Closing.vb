@@ -32,7 +32,7 @@ Partial Public Class frmTEMPerHUM16
         Return Nothing
     End Function
 
-    Private Sub c_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frmTEMPerHUM16_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Hiding first keeps the window from looking frozen while this handler blocks the UI
         ' thread below.
         Me.Visible = False

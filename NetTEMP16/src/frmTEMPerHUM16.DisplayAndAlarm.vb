@@ -274,27 +274,27 @@ Partial Public Class frmTEMPerHUM16
             lvwB.Items(AnoB(0)).SubItems(2).ForeColor = Color.Red
 
             '-----------------rank on Humidity ---------------------- colum 6
-            Dim AmaxAHUM As Double = -10
-            Dim AminAHUM As Double = 200
-            Dim nAminHUM(1) As Byte
+            Dim AmaxBHUM As Double = -10
+            Dim AminBHUM As Double = 200
+            Dim AnoBHUM(1) As Byte
             For i As Integer = 0 To 7
                 lvwB.Items(i).ForeColor = Color.Black
                 ' The temperature column decides whether a row's humidity takes part, as on
                 ' channel A.
                 If BRealTemp(i) <> "--" Then
-                    If Val(BRealHUM(i)) > AmaxAHUM Then
-                        AmaxAHUM = Val(BRealHUM(i))
-                        nAminHUM(0) = i
+                    If Val(BRealHUM(i)) > AmaxBHUM Then
+                        AmaxBHUM = Val(BRealHUM(i))
+                        AnoBHUM(0) = i
                     End If
-                    If Val(BRealHUM(i)) < AminAHUM Then
-                        AminAHUM = Val(BRealHUM(i))
-                        nAminHUM(1) = i
+                    If Val(BRealHUM(i)) < AminBHUM Then
+                        AminBHUM = Val(BRealHUM(i))
+                        AnoBHUM(1) = i
                     End If
                 End If
             Next i
 
-            lvwB.Items(nAminHUM(1)).SubItems(5).ForeColor = Color.Blue
-            lvwB.Items(nAminHUM(0)).SubItems(5).ForeColor = Color.Red
+            lvwB.Items(AnoBHUM(1)).SubItems(5).ForeColor = Color.Blue
+            lvwB.Items(AnoBHUM(0)).SubItems(5).ForeColor = Color.Red
 
             '-----------------Alarm-----------------------
             AlarmB(turnNO, Gloab_readTempAndHUMInfo(1))

@@ -9,7 +9,7 @@ Partial Public Class frmTEMPerHUM16
     '防止在启动时刷屏的开关
 
 
-    Private Sub frmNetTEMP16_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmTEMPerHUM16_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         '多语言的支持-----------------
         Dim localLanguage As String
