@@ -348,7 +348,7 @@ Public Class LanguageSwitch
         Do While (hte.MoveNext())
             entry = hte.Current()
             If entry.Key = key Then
-                Return (CType(entry.Value, String))
+                Return CType(entry.Value, String)
             End If
         Loop
         Return Nothing

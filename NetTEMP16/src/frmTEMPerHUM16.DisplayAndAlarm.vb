@@ -32,10 +32,10 @@ Partial Public Class frmTEMPerHUM16
         End If
 
         'NetTEMP A 通道处理
-        Gloab_readTempAndHUMInfo(0) = (Gloab_readTempAndHUMInfo(0) + AError(turnNO - 1))
+        Gloab_readTempAndHUMInfo(0) = Gloab_readTempAndHUMInfo(0) + AError(turnNO - 1)
         ' The per-sensor offsets are added to the temperatures only. Humidity in slots 2 and 3 is
         ' shown as read.
-        Gloab_readTempAndHUMInfo(1) = (Gloab_readTempAndHUMInfo(1) + BError(turnNO - 1))
+        Gloab_readTempAndHUMInfo(1) = Gloab_readTempAndHUMInfo(1) + BError(turnNO - 1)
 
         If AreadTemperatureHumidityOK Then
             ' The first good reading for a sensor seeds max, min and average. Otherwise the first
@@ -326,8 +326,8 @@ Partial Public Class frmTEMPerHUM16
                 If AreadTemperatureHumidityOK Then
                     ' Each point is labelled with the current time, and is added only while the
                     ' user has the sensor's box ticked.
-                    If chbA01.Checked Then AxTChartA.Series(0).AddXY(ChartxA, Gloab_readTempAndHUMInfo(0), FormatDateTime(Now, DateFormat.LongTime).ToString, 5)
-                    If chbA01Hum.Checked Then AxTChartA.Series(8).AddXY(ChartxA, Gloab_readTempAndHUMInfo(2), FormatDateTime(Now, DateFormat.LongTime).ToString, 5)
+                    If chbA01.Checked Then AxTChartA.Series(0).AddXY(ChartxA, Gloab_readTempAndHUMInfo(0), FormatDateTime(Now, DateFormat.LongTime), 5)
+                    If chbA01Hum.Checked Then AxTChartA.Series(8).AddXY(ChartxA, Gloab_readTempAndHUMInfo(2), FormatDateTime(Now, DateFormat.LongTime), 5)
                 Else
                     ' A failed read unticks the sensor's boxes, so its trend lines stop until the
                     ' user ticks them again.
@@ -336,120 +336,120 @@ Partial Public Class frmTEMPerHUM16
                 End If
 
                 If BreadTemperatureHumidityOK Then
-                    If chbB01.Checked Then AxTChartB.Series(0).AddXY(ChartxA, Gloab_readTempAndHUMInfo(1), FormatDateTime(Now, DateFormat.LongTime).ToString, 5)
-                    If chbB01Hum.Checked Then AxTChartB.Series(8).AddXY(ChartxA, Gloab_readTempAndHUMInfo(3), FormatDateTime(Now, DateFormat.LongTime).ToString, 5)
+                    If chbB01.Checked Then AxTChartB.Series(0).AddXY(ChartxA, Gloab_readTempAndHUMInfo(1), FormatDateTime(Now, DateFormat.LongTime), 5)
+                    If chbB01Hum.Checked Then AxTChartB.Series(8).AddXY(ChartxA, Gloab_readTempAndHUMInfo(3), FormatDateTime(Now, DateFormat.LongTime), 5)
                 Else
                     chbB01.Checked = False
                     chbB01Hum.Checked = False
                 End If
             Case 2
                 If AreadTemperatureHumidityOK Then
-                    If chbA02.Checked Then AxTChartA.Series(1).AddXY(ChartxA, Gloab_readTempAndHUMInfo(0), FormatDateTime(Now, DateFormat.LongTime).ToString, 5)
-                    If chbA02Hum.Checked Then AxTChartA.Series(9).AddXY(ChartxA, Gloab_readTempAndHUMInfo(2), FormatDateTime(Now, DateFormat.LongTime).ToString, 5)
+                    If chbA02.Checked Then AxTChartA.Series(1).AddXY(ChartxA, Gloab_readTempAndHUMInfo(0), FormatDateTime(Now, DateFormat.LongTime), 5)
+                    If chbA02Hum.Checked Then AxTChartA.Series(9).AddXY(ChartxA, Gloab_readTempAndHUMInfo(2), FormatDateTime(Now, DateFormat.LongTime), 5)
                 Else
                     chbA02.Checked = False
                     chbA02Hum.Checked = False
                 End If
 
                 If BreadTemperatureHumidityOK Then
-                    If chbB02.Checked Then AxTChartB.Series(1).AddXY(ChartxA, Gloab_readTempAndHUMInfo(1), FormatDateTime(Now, DateFormat.LongTime).ToString, 5)
-                    If chbB02Hum.Checked Then AxTChartB.Series(9).AddXY(ChartxA, Gloab_readTempAndHUMInfo(3), FormatDateTime(Now, DateFormat.LongTime).ToString, 5)
+                    If chbB02.Checked Then AxTChartB.Series(1).AddXY(ChartxA, Gloab_readTempAndHUMInfo(1), FormatDateTime(Now, DateFormat.LongTime), 5)
+                    If chbB02Hum.Checked Then AxTChartB.Series(9).AddXY(ChartxA, Gloab_readTempAndHUMInfo(3), FormatDateTime(Now, DateFormat.LongTime), 5)
                 Else
                     chbB02.Checked = False
                     chbB02Hum.Checked = False
                 End If
             Case 3
                 If AreadTemperatureHumidityOK Then
-                    If chbA03.Checked Then AxTChartA.Series(2).AddXY(ChartxA, Gloab_readTempAndHUMInfo(0), FormatDateTime(Now, DateFormat.LongTime).ToString, 5)
-                    If chbA03Hum.Checked Then AxTChartA.Series(10).AddXY(ChartxA, Gloab_readTempAndHUMInfo(2), FormatDateTime(Now, DateFormat.LongTime).ToString, 5)
+                    If chbA03.Checked Then AxTChartA.Series(2).AddXY(ChartxA, Gloab_readTempAndHUMInfo(0), FormatDateTime(Now, DateFormat.LongTime), 5)
+                    If chbA03Hum.Checked Then AxTChartA.Series(10).AddXY(ChartxA, Gloab_readTempAndHUMInfo(2), FormatDateTime(Now, DateFormat.LongTime), 5)
                 Else
                     chbA03.Checked = False
                     chbA03Hum.Checked = False
                 End If
 
                 If BreadTemperatureHumidityOK Then
-                    If chbB03.Checked Then AxTChartB.Series(2).AddXY(ChartxA, Gloab_readTempAndHUMInfo(1), FormatDateTime(Now, DateFormat.LongTime).ToString, 5)
-                    If chbB03Hum.Checked Then AxTChartB.Series(10).AddXY(ChartxA, Gloab_readTempAndHUMInfo(3), FormatDateTime(Now, DateFormat.LongTime).ToString, 5)
+                    If chbB03.Checked Then AxTChartB.Series(2).AddXY(ChartxA, Gloab_readTempAndHUMInfo(1), FormatDateTime(Now, DateFormat.LongTime), 5)
+                    If chbB03Hum.Checked Then AxTChartB.Series(10).AddXY(ChartxA, Gloab_readTempAndHUMInfo(3), FormatDateTime(Now, DateFormat.LongTime), 5)
                 Else
                     chbB03.Checked = False
                     chbB03Hum.Checked = False
                 End If
             Case 4
                 If AreadTemperatureHumidityOK Then
-                    If chbA04.Checked Then AxTChartA.Series(3).AddXY(ChartxA, Gloab_readTempAndHUMInfo(0), FormatDateTime(Now, DateFormat.LongTime).ToString, 5)
-                    If chbA04Hum.Checked Then AxTChartA.Series(11).AddXY(ChartxA, Gloab_readTempAndHUMInfo(2), FormatDateTime(Now, DateFormat.LongTime).ToString, 5)
+                    If chbA04.Checked Then AxTChartA.Series(3).AddXY(ChartxA, Gloab_readTempAndHUMInfo(0), FormatDateTime(Now, DateFormat.LongTime), 5)
+                    If chbA04Hum.Checked Then AxTChartA.Series(11).AddXY(ChartxA, Gloab_readTempAndHUMInfo(2), FormatDateTime(Now, DateFormat.LongTime), 5)
                 Else
                     chbA04.Checked = False
                     chbA04Hum.Checked = False
                 End If
 
                 If BreadTemperatureHumidityOK Then
-                    If chbB04.Checked Then AxTChartB.Series(3).AddXY(ChartxA, Gloab_readTempAndHUMInfo(1), FormatDateTime(Now, DateFormat.LongTime).ToString, 5)
-                    If chbB04Hum.Checked Then AxTChartB.Series(11).AddXY(ChartxA, Gloab_readTempAndHUMInfo(3), FormatDateTime(Now, DateFormat.LongTime).ToString, 5)
+                    If chbB04.Checked Then AxTChartB.Series(3).AddXY(ChartxA, Gloab_readTempAndHUMInfo(1), FormatDateTime(Now, DateFormat.LongTime), 5)
+                    If chbB04Hum.Checked Then AxTChartB.Series(11).AddXY(ChartxA, Gloab_readTempAndHUMInfo(3), FormatDateTime(Now, DateFormat.LongTime), 5)
                 Else
                     chbB04.Checked = False
                     chbB04Hum.Checked = False
                 End If
             Case 5
                 If AreadTemperatureHumidityOK Then
-                    If chbA05.Checked Then AxTChartA.Series(4).AddXY(ChartxA, Gloab_readTempAndHUMInfo(0), FormatDateTime(Now, DateFormat.LongTime).ToString, 5)
-                    If chbA05Hum.Checked Then AxTChartA.Series(12).AddXY(ChartxA, Gloab_readTempAndHUMInfo(2), FormatDateTime(Now, DateFormat.LongTime).ToString, 5)
+                    If chbA05.Checked Then AxTChartA.Series(4).AddXY(ChartxA, Gloab_readTempAndHUMInfo(0), FormatDateTime(Now, DateFormat.LongTime), 5)
+                    If chbA05Hum.Checked Then AxTChartA.Series(12).AddXY(ChartxA, Gloab_readTempAndHUMInfo(2), FormatDateTime(Now, DateFormat.LongTime), 5)
                 Else
                     chbA05.Checked = False
                     chbA05Hum.Checked = False
                 End If
 
                 If BreadTemperatureHumidityOK Then
-                    If chbB05.Checked Then AxTChartB.Series(4).AddXY(ChartxA, Gloab_readTempAndHUMInfo(1), FormatDateTime(Now, DateFormat.LongTime).ToString, 5)
-                    If chbB05Hum.Checked Then AxTChartB.Series(12).AddXY(ChartxA, Gloab_readTempAndHUMInfo(3), FormatDateTime(Now, DateFormat.LongTime).ToString, 5)
+                    If chbB05.Checked Then AxTChartB.Series(4).AddXY(ChartxA, Gloab_readTempAndHUMInfo(1), FormatDateTime(Now, DateFormat.LongTime), 5)
+                    If chbB05Hum.Checked Then AxTChartB.Series(12).AddXY(ChartxA, Gloab_readTempAndHUMInfo(3), FormatDateTime(Now, DateFormat.LongTime), 5)
                 Else
                     chbB05.Checked = False
                     chbB05Hum.Checked = False
                 End If
             Case 6
                 If AreadTemperatureHumidityOK Then
-                    If chbA06.Checked Then AxTChartA.Series(5).AddXY(ChartxA, Gloab_readTempAndHUMInfo(0), FormatDateTime(Now, DateFormat.LongTime).ToString, 5)
-                    If chbA06Hum.Checked Then AxTChartA.Series(13).AddXY(ChartxA, Gloab_readTempAndHUMInfo(2), FormatDateTime(Now, DateFormat.LongTime).ToString, 5)
+                    If chbA06.Checked Then AxTChartA.Series(5).AddXY(ChartxA, Gloab_readTempAndHUMInfo(0), FormatDateTime(Now, DateFormat.LongTime), 5)
+                    If chbA06Hum.Checked Then AxTChartA.Series(13).AddXY(ChartxA, Gloab_readTempAndHUMInfo(2), FormatDateTime(Now, DateFormat.LongTime), 5)
                 Else
                     chbA06.Checked = False
                     chbA06Hum.Checked = False
                 End If
 
                 If BreadTemperatureHumidityOK Then
-                    If chbB06.Checked Then AxTChartB.Series(5).AddXY(ChartxA, Gloab_readTempAndHUMInfo(1), FormatDateTime(Now, DateFormat.LongTime).ToString, 5)
-                    If chbB06Hum.Checked Then AxTChartB.Series(13).AddXY(ChartxA, Gloab_readTempAndHUMInfo(3), FormatDateTime(Now, DateFormat.LongTime).ToString, 5)
+                    If chbB06.Checked Then AxTChartB.Series(5).AddXY(ChartxA, Gloab_readTempAndHUMInfo(1), FormatDateTime(Now, DateFormat.LongTime), 5)
+                    If chbB06Hum.Checked Then AxTChartB.Series(13).AddXY(ChartxA, Gloab_readTempAndHUMInfo(3), FormatDateTime(Now, DateFormat.LongTime), 5)
                 Else
                     chbB06.Checked = False
                     chbB06Hum.Checked = False
                 End If
             Case 7
                 If AreadTemperatureHumidityOK Then
-                    If chbA07.Checked Then AxTChartA.Series(6).AddXY(ChartxA, Gloab_readTempAndHUMInfo(0), FormatDateTime(Now, DateFormat.LongTime).ToString, 5)
-                    If chbA07Hum.Checked Then AxTChartA.Series(14).AddXY(ChartxA, Gloab_readTempAndHUMInfo(2), FormatDateTime(Now, DateFormat.LongTime).ToString, 5)
+                    If chbA07.Checked Then AxTChartA.Series(6).AddXY(ChartxA, Gloab_readTempAndHUMInfo(0), FormatDateTime(Now, DateFormat.LongTime), 5)
+                    If chbA07Hum.Checked Then AxTChartA.Series(14).AddXY(ChartxA, Gloab_readTempAndHUMInfo(2), FormatDateTime(Now, DateFormat.LongTime), 5)
                 Else
                     chbA07.Checked = False
                     chbA07Hum.Checked = False
                 End If
 
                 If BreadTemperatureHumidityOK Then
-                    If chbB07.Checked Then AxTChartB.Series(6).AddXY(ChartxA, Gloab_readTempAndHUMInfo(1), FormatDateTime(Now, DateFormat.LongTime).ToString, 5)
-                    If chbB07Hum.Checked Then AxTChartB.Series(14).AddXY(ChartxA, Gloab_readTempAndHUMInfo(3), FormatDateTime(Now, DateFormat.LongTime).ToString, 5)
+                    If chbB07.Checked Then AxTChartB.Series(6).AddXY(ChartxA, Gloab_readTempAndHUMInfo(1), FormatDateTime(Now, DateFormat.LongTime), 5)
+                    If chbB07Hum.Checked Then AxTChartB.Series(14).AddXY(ChartxA, Gloab_readTempAndHUMInfo(3), FormatDateTime(Now, DateFormat.LongTime), 5)
                 Else
                     chbB07.Checked = False
                     chbB07Hum.Checked = False
                 End If
             Case 8
                 If AreadTemperatureHumidityOK Then
-                    If chbA08.Checked Then AxTChartA.Series(7).AddXY(ChartxA, Gloab_readTempAndHUMInfo(0), FormatDateTime(Now, DateFormat.LongTime).ToString, 5)
-                    If chbA08Hum.Checked Then AxTChartA.Series(15).AddXY(ChartxA, Gloab_readTempAndHUMInfo(2), FormatDateTime(Now, DateFormat.LongTime).ToString, 5)
+                    If chbA08.Checked Then AxTChartA.Series(7).AddXY(ChartxA, Gloab_readTempAndHUMInfo(0), FormatDateTime(Now, DateFormat.LongTime), 5)
+                    If chbA08Hum.Checked Then AxTChartA.Series(15).AddXY(ChartxA, Gloab_readTempAndHUMInfo(2), FormatDateTime(Now, DateFormat.LongTime), 5)
                 Else
                     chbA08.Checked = False
                     chbA08Hum.Checked = False
                 End If
 
                 If BreadTemperatureHumidityOK Then
-                    If chbB08.Checked Then AxTChartB.Series(7).AddXY(ChartxA, Gloab_readTempAndHUMInfo(1), FormatDateTime(Now, DateFormat.LongTime).ToString, 5)
-                    If chbB08Hum.Checked Then AxTChartB.Series(15).AddXY(ChartxA, Gloab_readTempAndHUMInfo(3), FormatDateTime(Now, DateFormat.LongTime).ToString, 5)
+                    If chbB08.Checked Then AxTChartB.Series(7).AddXY(ChartxA, Gloab_readTempAndHUMInfo(1), FormatDateTime(Now, DateFormat.LongTime), 5)
+                    If chbB08Hum.Checked Then AxTChartB.Series(15).AddXY(ChartxA, Gloab_readTempAndHUMInfo(3), FormatDateTime(Now, DateFormat.LongTime), 5)
                 Else
                     chbB08.Checked = False
                     chbB08Hum.Checked = False

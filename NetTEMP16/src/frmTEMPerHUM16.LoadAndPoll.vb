@@ -94,72 +94,72 @@ Partial Public Class frmTEMPerHUM16
 
         ' NumericUpDown.Value throws ArgumentOutOfRangeException when a saved limit lies outside
         ' the control's Minimum to Maximum. That would end the load before the port is opened.
-        numUperA01.Value = CDec(My.Settings.AUperA01)
+        numUperA01.Value = My.Settings.AUperA01
         AUperLimit(0) = My.Settings.AUperA01
-        numUperA02.Value = CDec(My.Settings.AUperA02)
+        numUperA02.Value = My.Settings.AUperA02
         AUperLimit(1) = My.Settings.AUperA02
-        numUperA03.Value = CDec(My.Settings.AUperA03)
+        numUperA03.Value = My.Settings.AUperA03
         AUperLimit(2) = My.Settings.AUperA03
-        numUperA04.Value = CDec(My.Settings.AUperA04)
+        numUperA04.Value = My.Settings.AUperA04
         AUperLimit(3) = My.Settings.AUperA04
-        numUperA05.Value = CDec(My.Settings.AUperA05)
+        numUperA05.Value = My.Settings.AUperA05
         AUperLimit(4) = My.Settings.AUperA05
-        numUperA06.Value = CDec(My.Settings.AUperA06)
+        numUperA06.Value = My.Settings.AUperA06
         AUperLimit(5) = My.Settings.AUperA06
-        numUperA07.Value = CDec(My.Settings.AUperA07)
+        numUperA07.Value = My.Settings.AUperA07
         AUperLimit(6) = My.Settings.AUperA07
-        numUperA08.Value = CDec(My.Settings.AUperA08)
+        numUperA08.Value = My.Settings.AUperA08
         AUperLimit(7) = My.Settings.AUperA08
 
-        numALowerA01.Value = CDec(My.Settings.ALowerA01)
+        numALowerA01.Value = My.Settings.ALowerA01
         ALowerLimit(0) = My.Settings.ALowerA01
-        numALowerA02.Value = CDec(My.Settings.ALowerA02)
+        numALowerA02.Value = My.Settings.ALowerA02
         ALowerLimit(1) = My.Settings.ALowerA02
-        numALowerA03.Value = CDec(My.Settings.ALowerA03)
+        numALowerA03.Value = My.Settings.ALowerA03
         ALowerLimit(2) = My.Settings.ALowerA03
-        numALowerA04.Value = CDec(My.Settings.ALowerA04)
+        numALowerA04.Value = My.Settings.ALowerA04
         ALowerLimit(3) = My.Settings.ALowerA04
-        numALowerA05.Value = CDec(My.Settings.ALowerA05)
+        numALowerA05.Value = My.Settings.ALowerA05
         ALowerLimit(4) = My.Settings.ALowerA05
-        numALowerA06.Value = CDec(My.Settings.ALowerA06)
+        numALowerA06.Value = My.Settings.ALowerA06
         ALowerLimit(5) = My.Settings.ALowerA06
-        numALowerA07.Value = CDec(My.Settings.ALowerA07)
+        numALowerA07.Value = My.Settings.ALowerA07
         ALowerLimit(6) = My.Settings.ALowerA07
-        numALowerA08.Value = CDec(My.Settings.ALowerA08)
+        numALowerA08.Value = My.Settings.ALowerA08
         ALowerLimit(7) = My.Settings.ALowerA08
 
-        numBUperB01.Value = CDec(My.Settings.BUperB01)
+        numBUperB01.Value = My.Settings.BUperB01
         BUperLimit(0) = My.Settings.BUperB01
-        numBUperB02.Value = CDec(My.Settings.BUperB02)
+        numBUperB02.Value = My.Settings.BUperB02
         BUperLimit(1) = My.Settings.BUperB02
-        numBUperB03.Value = CDec(My.Settings.BUperB03)
+        numBUperB03.Value = My.Settings.BUperB03
         BUperLimit(2) = My.Settings.BUperB03
-        numBUperB04.Value = CDec(My.Settings.BUperB04)
+        numBUperB04.Value = My.Settings.BUperB04
         BUperLimit(3) = My.Settings.BUperB04
-        numBUperB05.Value = CDec(My.Settings.BUperB05)
+        numBUperB05.Value = My.Settings.BUperB05
         BUperLimit(4) = My.Settings.BUperB05
-        numBUperB06.Value = CDec(My.Settings.BUperB06)
+        numBUperB06.Value = My.Settings.BUperB06
         BUperLimit(5) = My.Settings.BUperB06
-        numBUperB07.Value = CDec(My.Settings.BUperB07)
+        numBUperB07.Value = My.Settings.BUperB07
         BUperLimit(6) = My.Settings.BUperB07
-        numBUperB08.Value = CDec(My.Settings.BUperB08)
+        numBUperB08.Value = My.Settings.BUperB08
         BUperLimit(7) = My.Settings.BUperB08
 
-        numBLowerB01.Value = CDec(My.Settings.BLowerB01)
+        numBLowerB01.Value = My.Settings.BLowerB01
         BLowerLimit(0) = My.Settings.BLowerB01
-        numBLowerB02.Value = CDec(My.Settings.BLowerB02)
+        numBLowerB02.Value = My.Settings.BLowerB02
         BLowerLimit(1) = My.Settings.BLowerB02
-        numBLowerB03.Value = CDec(My.Settings.BLowerB03)
+        numBLowerB03.Value = My.Settings.BLowerB03
         BLowerLimit(2) = My.Settings.BLowerB03
-        numBLowerB04.Value = CDec(My.Settings.BLowerB04)
+        numBLowerB04.Value = My.Settings.BLowerB04
         BLowerLimit(3) = My.Settings.BLowerB04
-        numBLowerB05.Value = CDec(My.Settings.BLowerB05)
+        numBLowerB05.Value = My.Settings.BLowerB05
         BLowerLimit(4) = My.Settings.BLowerB05
-        numBLowerB06.Value = CDec(My.Settings.BLowerB06)
+        numBLowerB06.Value = My.Settings.BLowerB06
         BLowerLimit(5) = My.Settings.BLowerB06
-        numBLowerB07.Value = CDec(My.Settings.BLowerB07)
+        numBLowerB07.Value = My.Settings.BLowerB07
         BLowerLimit(6) = My.Settings.BLowerB07
-        numBLowerB08.Value = CDec(My.Settings.BLowerB08)
+        numBLowerB08.Value = My.Settings.BLowerB08
         BLowerLimit(7) = My.Settings.BLowerB08
 
         txtAWaveFile.Text = My.Settings.AWaveFile
@@ -184,9 +184,9 @@ Partial Public Class frmTEMPerHUM16
             '超限发送
             rabOverLimiteSending.Checked = True
         End If
-        numSendMailInterval.Value = CDec(My.Settings.MailSendInterval)
+        numSendMailInterval.Value = My.Settings.MailSendInterval
 
-        numRecordInterval.Value = CDec(My.Settings.RecordInterval)
+        numRecordInterval.Value = My.Settings.RecordInterval
 
         AError(0) = My.Settings.ErrorA01
         AError(1) = My.Settings.ErrorA02

@@ -15,28 +15,28 @@ Partial Public Class frmTEMPerHUM16
         Dim rowcol As ListView.SelectedListViewItemCollection = lvwA.SelectedItems
         If (rowcol.Count = 0) Then Exit Sub
        
-        txtANO.Text = rowcol((rowcol.Count - 1)).SubItems(0).Text
-        txtATemp.Text = rowcol((rowcol.Count - 1)).SubItems(1).Text
-        txtAMax.Text = rowcol((rowcol.Count - 1)).SubItems(2).Text
-        txtAMin.Text = rowcol((rowcol.Count - 1)).SubItems(3).Text
-        txtAAvg.Text = rowcol((rowcol.Count - 1)).SubItems(4).Text
-        txtAHUMhum.Text = rowcol((rowcol.Count - 1)).SubItems(5).Text
-        txtAHUMmax.Text = rowcol((rowcol.Count - 1)).SubItems(6).Text
-        txtAHUMmin.Text = rowcol((rowcol.Count - 1)).SubItems(7).Text
-        txtAHUMavg.Text = rowcol((rowcol.Count - 1)).SubItems(8).Text
-        txtANickname.Text = rowcol((rowcol.Count - 1)).SubItems(9).Text
+        txtANO.Text = rowcol(rowcol.Count - 1).SubItems(0).Text
+        txtATemp.Text = rowcol(rowcol.Count - 1).SubItems(1).Text
+        txtAMax.Text = rowcol(rowcol.Count - 1).SubItems(2).Text
+        txtAMin.Text = rowcol(rowcol.Count - 1).SubItems(3).Text
+        txtAAvg.Text = rowcol(rowcol.Count - 1).SubItems(4).Text
+        txtAHUMhum.Text = rowcol(rowcol.Count - 1).SubItems(5).Text
+        txtAHUMmax.Text = rowcol(rowcol.Count - 1).SubItems(6).Text
+        txtAHUMmin.Text = rowcol(rowcol.Count - 1).SubItems(7).Text
+        txtAHUMavg.Text = rowcol(rowcol.Count - 1).SubItems(8).Text
+        txtANickname.Text = rowcol(rowcol.Count - 1).SubItems(9).Text
 
 
     End Sub
     Private Sub txtANickname_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtANickname.KeyPress
 
         Dim rowcol As ListView.SelectedListViewItemCollection = lvwA.SelectedItems
-        ' Enter (character 13) both updates the list row and saves the nickname to settings.
+        ' Enter both updates the list row and saves the nickname to settings.
         ' Leaving the box only updates the list row.
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             If rowcol.Count = 0 Then Exit Sub
 
-            rowcol((rowcol.Count - 1)).SubItems(9).Text = txtANickname.Text      '保存名字
+            rowcol(rowcol.Count - 1).SubItems(9).Text = txtANickname.Text      '保存名字
 
             ' Row index 0..7 maps to settings A01..A08. Rows beyond the eighth get no saved
             ' nickname.
@@ -62,25 +62,25 @@ Partial Public Class frmTEMPerHUM16
         Dim rowcol As ListView.SelectedListViewItemCollection = lvwB.SelectedItems
         If (rowcol.Count = 0) Then Exit Sub
 
-        txtBNO.Text = rowcol((rowcol.Count - 1)).SubItems(0).Text
-        txtBTemp.Text = rowcol((rowcol.Count - 1)).SubItems(1).Text
-        txtBMax.Text = rowcol((rowcol.Count - 1)).SubItems(2).Text
-        txtBMin.Text = rowcol((rowcol.Count - 1)).SubItems(3).Text
-        txtBAvg.Text = rowcol((rowcol.Count - 1)).SubItems(4).Text
-        txtBHUMhum.Text = rowcol((rowcol.Count - 1)).SubItems(5).Text
-        txtBHUMmax.Text = rowcol((rowcol.Count - 1)).SubItems(6).Text
-        txtBHUMmin.Text = rowcol((rowcol.Count - 1)).SubItems(7).Text
-        txtBHUMavg.Text = rowcol((rowcol.Count - 1)).SubItems(8).Text
-        txtBNickname.Text = rowcol((rowcol.Count - 1)).SubItems(9).Text
+        txtBNO.Text = rowcol(rowcol.Count - 1).SubItems(0).Text
+        txtBTemp.Text = rowcol(rowcol.Count - 1).SubItems(1).Text
+        txtBMax.Text = rowcol(rowcol.Count - 1).SubItems(2).Text
+        txtBMin.Text = rowcol(rowcol.Count - 1).SubItems(3).Text
+        txtBAvg.Text = rowcol(rowcol.Count - 1).SubItems(4).Text
+        txtBHUMhum.Text = rowcol(rowcol.Count - 1).SubItems(5).Text
+        txtBHUMmax.Text = rowcol(rowcol.Count - 1).SubItems(6).Text
+        txtBHUMmin.Text = rowcol(rowcol.Count - 1).SubItems(7).Text
+        txtBHUMavg.Text = rowcol(rowcol.Count - 1).SubItems(8).Text
+        txtBNickname.Text = rowcol(rowcol.Count - 1).SubItems(9).Text
 
     End Sub
     Private Sub txtBNickname_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtBNickname.KeyPress
 
         Dim rowcol As ListView.SelectedListViewItemCollection = lvwB.SelectedItems
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             If rowcol.Count = 0 Then Exit Sub
 
-            rowcol((rowcol.Count - 1)).SubItems(9).Text = txtBNickname.Text
+            rowcol(rowcol.Count - 1).SubItems(9).Text = txtBNickname.Text
 
             ' Row index 0..7 maps to settings B01..B08, as for group A.
             Select Case rowcol(rowcol.Count - 1).Index + 1
@@ -106,14 +106,14 @@ Partial Public Class frmTEMPerHUM16
         ' here. The B handler checks Count instead.
         On Error Resume Next
         Dim rowcol As ListView.SelectedListViewItemCollection = lvwA.SelectedItems
-        rowcol((rowcol.Count - 1)).SubItems(9).Text = txtANickname.Text
+        rowcol(rowcol.Count - 1).SubItems(9).Text = txtANickname.Text
 
     End Sub
     Private Sub txtBNickname_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBNickname.Leave
 
         Dim rowcol As ListView.SelectedListViewItemCollection = lvwB.SelectedItems
         If rowcol.Count = 0 Then Exit Sub
-        rowcol((rowcol.Count - 1)).SubItems(9).Text = txtBNickname.Text
+        rowcol(rowcol.Count - 1).SubItems(9).Text = txtBNickname.Text
 
     End Sub
 
