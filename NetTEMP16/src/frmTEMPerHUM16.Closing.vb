@@ -1,7 +1,5 @@
-Imports TEECHART
 Imports SerialPortClassLab
 Imports System.Threading
-Imports NetTEMP16.CSerialPortEvents
 
 Partial Public Class frmTEMPerHUM16
     Inherits System.Windows.Forms.Form
