@@ -853,7 +853,7 @@ hadError:
         Dim A1 As String
         Dim A2 As String
 
-        Dim resualt_Humid As Double
+        Dim linearC3 As Double
 
         Dim C2 As String()
         Dim B1 As Double()
@@ -861,14 +861,14 @@ hadError:
         Dim ResultHex As Byte()
         Dim readPdata As Byte()
 
-        Dim valueT_Temp As Decimal
-        Dim valueT_Humid As Decimal
-        Dim absHN As Decimal
-        Dim c1N As Decimal
+        Dim linearC1 As Decimal
+        Dim linearC2 As Decimal
+        Dim compensationT1 As Decimal
+        Dim compensationT2 As Decimal
         Dim resualt_TempHumid1 As Double()
 
-        Dim HumResualt As Double()
-        Dim tempResualt As Double()
+        Dim lineTemp As Double()
+        Dim linearHum As Double()
 
         Dim chkP0 As Boolean
         Dim chkP1 As Boolean
@@ -1065,15 +1065,15 @@ hadError:
         resualt_TempHumid1(1) = hf(1) * 0.01 - 40
         System.Threading.Thread.Sleep(1)
 
-        valueT_Temp = -4
-        valueT_Humid = 0.0405D
-        resualt_Humid = -0.0000028
+        linearC1 = -4
+        linearC2 = 0.0405D
+        linearC3 = -0.0000028
         '' linear sensitiveity 12 bit
-        absHN = 1 / (10 ^ 2)
+        compensationT1 = 1 / (10 ^ 2)
         '' Linear sensitiveity 8 bit
-        c1N = 8 / (10 ^ 5)
-        ReDim HumResualt(1)
-        ReDim tempResualt(1)
+        compensationT2 = 8 / (10 ^ 5)
+        ReDim lineTemp(1)
+        ReDim linearHum(1)
         ReDim B1(1)
         '' set p0 p1 read temp and humidity
         ' p0 : start
@@ -1237,10 +1237,10 @@ hadError:
         ' linear part is -0.0000028*h*h + 0.0405*h - 4, and (T - 25)*(0.01 + 0.00008*h) is added
         ' to it. For example, h = 1000 at 25 °C gives 33.7 %.
         If chkP0 = True Then
-            HumResualt(0) = resualt_TempHumid1(0)
-            tempResualt(0) = resualt_Humid * hf(0) * hf(0) + valueT_Humid * hf(0) + valueT_Temp
-            resualt_TempHumid1(2) = (HumResualt(0) - 25) * _
-            (absHN + c1N * hf(0)) + tempResualt(0)
+            lineTemp(0) = resualt_TempHumid1(0)
+            linearHum(0) = linearC3 * hf(0) * hf(0) + linearC2 * hf(0) + linearC1
+            resualt_TempHumid1(2) = (lineTemp(0) - 25) * _
+            (compensationT1 + compensationT2 * hf(0)) + linearHum(0)
             ' The result is kept within 0.1..100 %. The value 200 in the Else branch marks a
             ' sensor that did not answer and is never produced by the formula.
             If resualt_TempHumid1(2) > 100 Then
@@ -1256,10 +1256,10 @@ hadError:
         End If
 
         If chkP1 = True Then
-            HumResualt(1) = resualt_TempHumid1(1)
-            tempResualt(1) = resualt_Humid * hf(1) * hf(1) + valueT_Humid * hf(1) + valueT_Temp
-            resualt_TempHumid1(3) = (HumResualt(1) - 25) * _
-            (absHN + c1N * hf(1)) + tempResualt(1)
+            lineTemp(1) = resualt_TempHumid1(1)
+            linearHum(1) = linearC3 * hf(1) * hf(1) + linearC2 * hf(1) + linearC1
+            resualt_TempHumid1(3) = (lineTemp(1) - 25) * _
+            (compensationT1 + compensationT2 * hf(1)) + linearHum(1)
             If resualt_TempHumid1(3) > 100 Then
                 resualt_TempHumid1(3) = 100
 
