@@ -19,9 +19,6 @@ Partial Public Class frmTEMPerHUM16
         Dim AreadTemperatureHumidityOK As Boolean = True
         Dim BreadTemperatureHumidityOK As Boolean = True
 
-        '多线程操作不安全的处理
-        System.Windows.Forms.Control.CheckForIllegalCrossThreadCalls = False
-
         ' A temperature of exactly 999, as read before any offset, marks a failed read. The row then
         ' shows "--" instead of figures, and its alarm and chart point are skipped.
         If Gloab_readTempAndHUMInfo(0) = 999 Then

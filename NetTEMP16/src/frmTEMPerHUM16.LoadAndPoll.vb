@@ -256,7 +256,6 @@ Partial Public Class frmTEMPerHUM16
     Public Sub read()
         ' read runs on a worker thread, so it hands labInfo and GUIControl to the UI thread with
         ' Invoke and waits for them there.
-        Control.CheckForIllegalCrossThreadCalls = False
         ' The first call has no reading to show, so it only sets isFirsGUI. From the second call
         ' on, GUIControl runs before this call replaces Gloab_readTempAndHUMInfo, so it shows the
         ' previous poll.
